@@ -47,15 +47,10 @@ Public Class formКассовыеДокументы
 
         Dim report As Reports = galdelix.Core.INIT.ReportInfo(ReportID)
 
-        Static Один As Integer = 0
-        If Один = 0 Then
-            If InStr(report.ListQueries, "WHERE") = 0 Then
-                ' The WHERE filter on idДокумент is added only on this form's first print, and
-                ' only if the query has none. Val turns a blank or non-numeric code into 0, so
-                ' only digits reach the SQL text.
-                report.ListQueries = "SELECT * FROM " + CStr(report.ListQueries) + " WHERE [idДокумент]=" + CStr(CLng(Val(Me.idДокумент.Text)))
-            End If
-            Один = 1
+        If InStr(report.ListQueries, "WHERE") = 0 Then
+            ' The WHERE filter on idДокумент is added only if the query has none. Val turns a
+            ' blank or non-numeric code into 0, so only digits reach the SQL text.
+            report.ListQueries = "SELECT * FROM " + CStr(report.ListQueries) + " WHERE [idДокумент]=" + CStr(CLng(Val(Me.idДокумент.Text)))
         End If
 
         R.OpenReport(report)
@@ -65,7 +60,7 @@ Public Class formКассовыеДокументы
     Private Sub ButtonBook_Click(sender As Object, e As EventArgs) Handles ButtonBook.Click
 
         ' The book covers one day, from Дата to Дата.
-        OpenCashBook(Дата.Value, Дата.Value)
+        Cash.OpenCashBook(Дата.Value, Дата.Value)
 
     End Sub
 

@@ -54,7 +54,8 @@ Partial Friend NotInheritable Class MySettings
         End Get
     End Property
     
-    <Global.System.Configuration.UserScopedSettingAttribute()>  _
+    <Global.System.Configuration.UserScopedSettingAttribute(),  _
+     Global.System.Configuration.DefaultSettingValueAttribute("")>  _
     Public Property ConnectionString() As String
         Get
             Return DirectCast(Me("ConnectionString"),String)
@@ -64,7 +65,8 @@ Partial Friend NotInheritable Class MySettings
         End Set
     End Property
     
-    <Global.System.Configuration.UserScopedSettingAttribute()>  _
+    <Global.System.Configuration.UserScopedSettingAttribute(),  _
+     Global.System.Configuration.DefaultSettingValueAttribute("")>  _
     Public Property DatabaseName() As String
         Get
             Return DirectCast(Me("DatabaseName"),String)
@@ -77,4 +79,16 @@ End Class
 End Namespace
 
 Namespace My
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
+    Friend Module MySettingsProperty
+        
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
+        Friend ReadOnly Property Settings() As Global.galdelix.My.MySettings
+            Get
+                Return Global.galdelix.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace

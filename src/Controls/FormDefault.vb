@@ -1,0 +1,111 @@
+Imports System.Data.Common
+
+Namespace Controls
+    ''' <summary>
+    ''' The record card: a [Menu] row names the table and key column; the card loads the record with
+    ''' that key (none for a new one) into every control whose Name is a column.
+    ''' </summary>
+    Public Class FormDefault
+        Inherits Form
+
+        Public Property My_Tabs As String()
+        ''' <summary>The [Menu] row of the catalogue: TableName, KeyField, ConnectionID.</summary>
+        Public MenuRow As Core.Menus
+        ''' <summary>The record shown; a new record is an added row.</summary>
+        Public Record As DataRow
+        Protected WithEvents TopStrip As New ToolStrip
+        Private WithEvents ReportButton As New ToolStripButton("Кассовая книга") With {.Name = "Report"}
+
+        Public Sub New()
+            TopStrip.Items.Add(ReportButton)
+            Controls.Add(TopStrip)
+        End Sub
+
+        ''' <summary>Shows the card for the record with that key, or for a new record.</summary>
+        Public Sub Open(ByVal menu As Core.Menus, Optional ByVal key As Object = Nothing)
+            MenuRow = menu
+            LoadRecord(key)
+            Show()
+        End Sub
+
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            TopStrip.SendToBack()
+            For Each c As MyComboBox In FieldControls().OfType(Of MyComboBox)()
+                c.FillList()
+            Next
+            If Record Is Nothing AndAlso MenuRow IsNot Nothing Then LoadRecord(Nothing)
+            ShowRecord()
+            MyBase.OnLoad(e)
+        End Sub
+
+        ''' <summary>Every control of the card, at any depth.</summary>
+        Friend Function FieldControls(Optional ByVal parent As Control = Nothing) As List(Of Control)
+            Dim list As New List(Of Control)
+            For Each c As Control In If(parent, Me).Controls
+                list.Add(c)
+                list.AddRange(FieldControls(c))
+            Next
+            Return list
+        End Function
+
+        ''' <summary>Reads the record with that key (Nothing: an empty new row) on the menu's connection.</summary>
+        Public Sub LoadRecord(ByVal key As Object)
+            Dim da = New Core.MyAdapter().GetDbDataAdapter("SELECT * FROM [" & MenuRow.TableName & "] WHERE [" & MenuRow.KeyField & "] = ?", CommandType.Text, MenuRow.ConnectionID, True)
+            If da Is Nothing Then Return
+            Dim p As DbParameter = da.SelectCommand.CreateParameter()
+            p.Value = If(key, DBNull.Value)
+            da.SelectCommand.Parameters.Add(p)
+            Dim dt As New DataTable(MenuRow.TableName)
+            da.Fill(dt)
+            If dt.Rows.Count = 0 Then dt.Rows.Add(dt.NewRow)
+            Record = dt.Rows(0)
+        End Sub
+
+        ''' <summary>Puts the record into the controls named as its columns, and sets the card's grids.</summary>
+        Public Sub ShowRecord()
+            If Record Is Nothing Then Return
+            For Each c As Control In FieldControls()
+                If Record.Table.Columns.Contains(c.Name) Then
+                    Dim v As Object = Record(c.Name)
+                    If TypeOf c Is CheckBox Then
+                        CType(c, CheckBox).Checked = Core.INIT.nz(v, False)
+                    ElseIf TypeOf c Is DateTimePicker Then
+                        If Not IsDBNull(v) Then CType(c, DateTimePicker).Value = v
+                    ElseIf TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DataSource IsNot Nothing Then
+                        CType(c, ComboBox).SelectedValue = v
+                        If IsDBNull(v) Then CType(c, ComboBox).SelectedIndex = -1
+                    Else
+                        c.Text = v.ToString
+                    End If
+                End If
+                If TypeOf c Is PageDataGrid AndAlso c.Name.StartsWith("PageDataGrid_") Then
+                    CType(c, PageDataGrid).Setting("Каталог_" & c.Name.Substring(13), "[" & MenuRow.KeyField & "] = " & CLng(Val(Core.INIT.nz(Record(MenuRow.KeyField), 0).ToString)), MenuRow.ConnectionID, False, True)
+                End If
+            Next
+        End Sub
+
+        ''' <summary>Copies the controls named as columns into the record, the key column aside.</summary>
+        Public Sub ReadControls()
+            For Each c As Control In FieldControls()
+                If Not Record.Table.Columns.Contains(c.Name) OrElse c.Name = MenuRow.KeyField Then Continue For
+                Dim col As DataColumn = Record.Table.Columns(c.Name)
+                Dim v As Object
+                If TypeOf c Is CheckBox Then
+                    v = CType(c, CheckBox).Checked
+                ElseIf TypeOf c Is DateTimePicker Then
+                    v = CType(c, DateTimePicker).Value
+                ElseIf TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DataSource IsNot Nothing Then
+                    v = Core.INIT.nz(CType(c, ComboBox).SelectedValue, DBNull.Value)
+                Else
+                    v = Core.INIT.nz(c.Text, DBNull.Value)
+                    If col.DataType IsNot GetType(String) AndAlso col.DataType IsNot GetType(Object) AndAlso Not IsDBNull(v) Then v = Convert.ChangeType(v, col.DataType)
+                End If
+                If Not Record(col).Equals(v) Then Record(col) = v
+            Next
+        End Sub
+
+        Private Sub ReportButton_Click(sender As Object, e As EventArgs) Handles ReportButton.Click
+            DoCmd.TopButtonClick(Me, "Report")
+        End Sub
+    End Class
+End Namespace
