@@ -64,7 +64,11 @@ Namespace Controls
         ''' <summary>Puts the record into the controls named as its columns, and sets the card's grids.</summary>
         Public Sub ShowRecord()
             If Record Is Nothing Then Return
-            For Each c As Control In FieldControls()
+            ' Filtered lists come last, once the controls they filter by hold the record.
+            Dim controls1 = FieldControls()
+            controls1 = controls1.Where(Function(c) Not IsFiltered(c)).Concat(controls1.Where(AddressOf IsFiltered)).ToList
+            For Each c As Control In controls1
+                If IsFiltered(c) Then CType(c, MyComboBox).FillList()
                 If Record.Table.Columns.Contains(c.Name) Then
                     Dim v As Object = Record(c.Name)
                     If TypeOf c Is CheckBox Then
@@ -83,6 +87,10 @@ Namespace Controls
                 End If
             Next
         End Sub
+
+        Private Shared Function IsFiltered(ByVal c As Control) As Boolean
+            Return TypeOf c Is MyComboBox AndAlso CType(c, MyComboBox).My_Filter <> ""
+        End Function
 
         ''' <summary>Copies the controls named as columns into the record, the key column aside.</summary>
         Public Sub ReadControls()

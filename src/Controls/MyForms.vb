@@ -76,7 +76,7 @@ Namespace Controls
                 DoCmd.Run(menu.Tag, menu.ArgID)
                 Return
             End If
-            Dim frm As Form = Activator.CreateInstance(GetType(MyForm_Menu).Assembly.GetTypes.First(Function(t) t.Name = menu.FormName))
+            Dim frm As Form = Activator.CreateInstance(GetType(MyForm_Menu).Assembly.GetType("galdelix." & menu.FormName, True))
             If TypeOf frm Is FormDefault Then CType(frm, FormDefault).Open(menu) Else frm.Show()
         End Sub
     End Class

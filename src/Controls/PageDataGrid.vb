@@ -87,7 +87,7 @@ Namespace Controls
 
         ''' <summary>Opens the key's record (Nothing: a new one) in the menu row's card; False when it has none.</summary>
         Public Function OpenCard(ByVal key As Object) As Boolean
-            Dim t As Type = Me.GetType.Assembly.GetTypes.FirstOrDefault(Function(x) x.Name = Menu.CardForm)
+            Dim t As Type = GetType(PageDataGrid).Assembly.GetType("galdelix." & Menu.CardForm)
             If Menu.CardForm = "" OrElse t Is Nothing Then Return False
             CType(Activator.CreateInstance(t), FormDefault).Open(Menu, key)
             Return True
