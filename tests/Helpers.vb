@@ -21,6 +21,8 @@ Public MustInherit Class DataTest
         Next
         AppDomain.CurrentDomain.SetData("DataDirectory", Folder)
         INIT.LoginConnectionID = 1
+        Messages.Clear()
+        Dialogs.Clear()
         Closer.Start()
     End Sub
 
@@ -68,7 +70,8 @@ Public MustInherit Class DataTest
 
     ''' <summary>Calls a private event handler of a form, as the user's action raises it.</summary>
     Protected Shared Sub Raise(ByVal target As Object, ByVal handler As String)
-        target.GetType.GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public).Invoke(target, {Nothing, EventArgs.Empty})
+        Dim method = target.GetType.GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public)
+        method.Invoke(target, If(method.GetParameters.Length = 1, {EventArgs.Empty}, {Nothing, EventArgs.Empty}))
     End Sub
 
     Protected Shared Function Card(Of T As Controls.FormDefault)(ByVal tag As String, Optional ByVal key As Object = Nothing) As T

@@ -75,9 +75,8 @@ Namespace Controls
                         CType(c, CheckBox).Checked = Core.INIT.nz(v, False)
                     ElseIf TypeOf c Is DateTimePicker Then
                         If Not IsDBNull(v) Then CType(c, DateTimePicker).Value = v
-                    ElseIf TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DataSource IsNot Nothing Then
-                        CType(c, ComboBox).SelectedValue = v
-                        If IsDBNull(v) Then CType(c, ComboBox).SelectedIndex = -1
+                    ElseIf TypeOf c Is MyComboBox AndAlso CType(c, ComboBox).DataSource IsNot Nothing Then
+                        CType(c, MyComboBox).SetValue(v)
                     Else
                         c.Text = v.ToString
                     End If

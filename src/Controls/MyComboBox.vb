@@ -84,12 +84,30 @@ Namespace Controls
                 Text = text1
                 Return
             End If
+            If dt.Columns(0).DataType Is GetType(Long) Then
+                ' Ids come back as Long; the list holds Integer values, as the code sets them.
+                Dim ids As DataTable = dt.Clone()
+                ids.Columns(0).DataType = GetType(Integer)
+                For Each r As DataRow In dt.Rows
+                    ids.ImportRow(r)
+                Next
+                dt = ids
+            End If
             If My_IsAddBlankRow Then dt.Rows.InsertAt(dt.NewRow, 0)
             Dim selected As Object = SelectedValue
             DisplayMember = dt.Columns(Math.Min(1, dt.Columns.Count - 1)).ColumnName
             ValueMember = dt.Columns(0).ColumnName
             DataSource = dt
             If selected IsNot Nothing Then SelectedValue = selected Else SelectedIndex = -1
+        End Sub
+
+        ''' <summary>Selects the item of that value (converted to the list's value type); none for DBNull.</summary>
+        Public Sub SetValue(ByVal value As Object)
+            If Core.INIT.nz(value, Nothing) Is Nothing Then
+                SelectedIndex = -1
+            Else
+                SelectedValue = Convert.ChangeType(value, CType(DataSource, DataTable).Columns(0).DataType)
+            End If
         End Sub
 
         Protected Overrides Sub OnEnter(e As EventArgs)
