@@ -30,6 +30,9 @@ Namespace Controls
 
         Protected Overrides Sub OnLoad(e As EventArgs)
             TopStrip.SendToBack()
+            ' Under a smaller font the scaled card would cut its content off: it grows to fit it.
+            Dim body = Controls.Cast(Of Control).FirstOrDefault(Function(c) c.Dock = DockStyle.Fill)
+            If body IsNot Nothing Then ClientSize = New Size(Math.Max(ClientSize.Width, body.PreferredSize.Width), Math.Max(ClientSize.Height, body.PreferredSize.Height + TopStrip.Height))
             For Each c As MyComboBox In FieldControls().OfType(Of MyComboBox)()
                 c.FillList()
             Next

@@ -7,8 +7,10 @@ Namespace Controls
             Dim tlp = TryCast(ctl.Parent, TableLayoutPanel)
             If lbl Is Nothing AndAlso (caption = "" OrElse tlp Is Nothing OrElse tlp.GetColumn(ctl) < 1) Then Return
             If lbl Is Nothing Then
-                lbl = New Label With {.AutoSize = True, .Anchor = AnchorStyles.Right, .TextAlign = ContentAlignment.MiddleRight}
-                tlp.Controls.Add(lbl, tlp.GetColumn(ctl) - 1, tlp.GetRow(ctl))
+                Dim caption1 As New Label With {.AutoSize = True, .Anchor = AnchorStyles.Right, .TextAlign = ContentAlignment.MiddleRight}
+                tlp.Controls.Add(caption1, tlp.GetColumn(ctl) - 1, tlp.GetRow(ctl))
+                AddHandler ctl.VisibleChanged, Sub() caption1.Visible = ctl.Visible
+                lbl = caption1
             End If
             lbl.Text = caption
         End Sub
@@ -27,7 +29,7 @@ Namespace Controls
 
         Private caption As String = ""
         Private captionLabel As Label
-        Private ReadOnly waterMark As New Label With {.AutoSize = False, .Dock = DockStyle.Fill, .BackColor = Color.Transparent, .Visible = False}
+        Private ReadOnly waterMark As New Label With {.AutoSize = False, .Location = New Point(1, 1), .Anchor = AnchorStyles.Left Or AnchorStyles.Top Or AnchorStyles.Right Or AnchorStyles.Bottom, .BackColor = SystemColors.Window, .Visible = False}
 
         Public Property My_Name As String
         Public Property My_ConnectionID As Integer = -1
@@ -39,6 +41,7 @@ Namespace Controls
         Public Property My_RegularExpression As String = ""
 
         Public Sub New()
+            waterMark.Size = ClientSize - New Size(2, 2)
             Controls.Add(waterMark)
             AddHandler waterMark.Click, Sub() Focus()
         End Sub
