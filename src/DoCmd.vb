@@ -34,17 +34,18 @@ Public Class DoCmd
 
                     If fls.Count <> 0 Then
                         ' With several matches, the first file GetFiles returns is the one
-                        ' started, using its associated program.
-                        System.Diagnostics.Process.Start(fls(0))
+                        ' started, using its associated program (Mono's shell execute does not
+                        ' reach the desktop opener, so it is named).
+                        System.Diagnostics.Process.Start("xdg-open", """" & fls(0) & """")
                     Else
                         MsgBox("Программа не найдена!", MsgBoxStyle.Critical, "Администратор")
                     End If
                 Case "MsProgram"
                     ' An unrecognised ArgID does nothing, and the function still returns True.
                     If ArgID = "Access" Then
-                        System.Diagnostics.Process.Start("http://www.microsoft.com/ru-ru/download/details.aspx?id=10910")
+                        System.Diagnostics.Process.Start("xdg-open", "http://www.microsoft.com/ru-ru/download/details.aspx?id=10910")
                     ElseIf ArgID = "SqlServer" Then
-                        System.Diagnostics.Process.Start("http://www.microsoft.com/ru-ru/download/details.aspx?id=42299")
+                        System.Diagnostics.Process.Start("xdg-open", "http://www.microsoft.com/ru-ru/download/details.aspx?id=42299")
                     End If
             End Select
             ' True only means no exception was raised, including for tags matched by no Case.

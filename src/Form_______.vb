@@ -15,15 +15,15 @@ Public Class FormКаталог
     Private Sub DataGridView1_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
         ' RowIndex -1 is the header row; only the support catalogue is coloured.
         If e.RowIndex <> -1 AndAlso MenuTag <> "Каталог_Сотрудники" AndAlso MenuTag = "Каталог_SUPPORT" Then
-            If DataGridView1.Rows(e.RowIndex).Cells("StatusID").Value = 2 Then
+            If galdelix.Core.INIT.nz(DataGridView1.Rows(e.RowIndex).Cells("StatusID").Value, -1) = 2 Then
                 DataGridView1.Rows(e.RowIndex).DefaultCellStyle.ForeColor = Color.Gray
                 Return
             End If
-            If DataGridView1.Rows(e.RowIndex).Cells("StatusID").Value = 0 Then
+            If galdelix.Core.INIT.nz(DataGridView1.Rows(e.RowIndex).Cells("StatusID").Value, -1) = 0 Then
                 DataGridView1.Rows(e.RowIndex).DefaultCellStyle.ForeColor = Color.Green
                 Return
             End If
-            ' Other statuses reset to black, or the row keeps an earlier colour.
+            ' Other statuses, and a row just started, reset to black, or the row keeps an earlier colour.
             DataGridView1.Rows(e.RowIndex).DefaultCellStyle.ForeColor = Color.Black
         End If
     End Sub

@@ -333,7 +333,7 @@ Public Class formОтчеты
             Using fs As New IO.FileStream(filename, IO.FileMode.Create)
                 fs.Write(bytes, 0, bytes.Length)
             End Using
-            Process.Start(filename)
+            Process.Start("xdg-open", """" & filename & """")
             Return filename
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Форма отчета")

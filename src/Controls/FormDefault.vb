@@ -67,10 +67,11 @@ Namespace Controls
         ''' <summary>Puts the record into the controls named as its columns, and sets the card's grids.</summary>
         Public Sub ShowRecord()
             If Record Is Nothing Then Return
-            ' Filtered lists come last, once the controls they filter by hold the record.
-            Dim controls1 = FieldControls()
-            controls1 = controls1.Where(Function(c) Not IsFiltered(c)).Concat(controls1.Where(AddressOf IsFiltered)).ToList
-            For Each c As Control In controls1
+            ' Lists first, filtered ones once the controls they filter by hold the record, then the
+            ' other fields again, so that what the lists' handlers write gives way to the record.
+            Dim all = FieldControls()
+            Dim others = all.Where(Function(x) Not TypeOf x Is ComboBox)
+            For Each c As Control In all.Where(Function(x) TypeOf x Is ComboBox AndAlso Not IsFiltered(x)).Concat(others).Concat(all.Where(AddressOf IsFiltered)).Concat(others)
                 If IsFiltered(c) Then CType(c, MyComboBox).FillList()
                 If Record.Table.Columns.Contains(c.Name) Then
                     Dim v As Object = Record(c.Name)
