@@ -52,7 +52,7 @@ Namespace Core
 
         ''' <summary>The file Name in the program folder's subfolder for that type.</summary>
         Public Shared Function FileName(ByVal Folder As FolderType, ByVal Name As String, Optional ByVal Create As Boolean = False) As String
-            Dim dir As String = IO.Path.Combine(System.Windows.Forms.Application.StartupPath, Folder.ToString)
+            Dim dir As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(App).Assembly.Location), Folder.ToString)
             If Create Then IO.Directory.CreateDirectory(dir)
             Return IO.Path.Combine(dir, Name)
         End Function
