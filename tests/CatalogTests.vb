@@ -51,7 +51,8 @@ Public Class CatalogTests
         Assert.That(Scalar("SELECT Count(*) FROM [SUPPORT] WHERE idSupport = 2"), [Is].EqualTo(0))
 
         Click(grid, "New")
-        Assert.That(grid.DataGridView1.CurrentCell.RowIndex, [Is].EqualTo(grid.Table.Rows.Count), "SUPPORT has no card: New starts a row in the grid")
+        Assert.That(CType(grid.DataGridView1.CurrentRow.DataBoundItem, DataRowView).Row, [Is].SameAs(started.Single), "SUPPORT has no card: New starts a row in the grid, handed on for its defaults")
+        Assert.That(started.Single.RowState, [Is].EqualTo(DataRowState.Added))
     End Sub
 
     <Test> Public Sub SupportRowsAreColouredByStatus()

@@ -21,9 +21,13 @@ Public Class StartTests
         login.Databases.SelectedIndex = 0
         login.ButtonOK.PerformClick() : Pump()
         Assert.That(INIT.LoginConnectionID, [Is].EqualTo(1))
-        Assert.That(Global.galdelix.My.MySettings.Default.DatabaseName, [Is].EqualTo("Кассовая книга"))
+        Global.galdelix.My.MySettings.Default.Save()
+        Assert.That(New Global.galdelix.My.MySettings().DatabaseName, [Is].EqualTo("Кассовая книга"), "saved for the next start")
         Assert.That(login.IsDisposed, [Is].True)
         Assert.That(Application.OpenForms.OfType(Of MyForm_Menu).Single.Controls(0).Controls.Count, [Is].EqualTo(13))
+        Dim again As New formLogin
+        again.Show() : Pump()
+        Assert.That(again.Databases.Text, [Is].EqualTo("Кассовая книга"), "the choice is preselected")
     End Sub
 
     <Test> Public Sub MenuButtonOpensItsCatalogue()

@@ -72,10 +72,11 @@ Namespace Controls
 
         ''' <summary>Opens an empty card, or starts a new row where the table has no card.</summary>
         Public Sub NewRecord()
-            If Not OpenCard(Nothing) AndAlso DataGridView1.AllowUserToAddRows Then
-                DataGridView1.CurrentCell = DataGridView1.Rows(DataGridView1.NewRowIndex).Cells(0)
-                DataGridView1.BeginEdit(False)
-            End If
+            If OpenCard(Nothing) OrElse DataGridView1.ReadOnly Then Return
+            Dim row As DataRow = Table.NewRow
+            PageNavigator1.RaiseDefaultValuesNeeded(row)
+            Table.Rows.Add(row)
+            DataGridView1.CurrentCell = DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) r.DataBoundItem IsNot Nothing AndAlso CType(r.DataBoundItem, DataRowView).Row Is row).Cells(0)
         End Sub
 
         Public Sub DeleteRow()
@@ -98,9 +99,14 @@ Namespace Controls
             OpenCard(CType(DataGridView1.Rows(e.RowIndex).DataBoundItem, DataRowView).Row(Menu.KeyField))
         End Sub
 
-        Private Sub DataGridView1_DefaultValuesNeeded(sender As Object, e As DataGridViewRowEventArgs) Handles DataGridView1.DefaultValuesNeeded
+        Private Started As DataRow
+
+        ''' <summary>A row the user starts, once (Mono raises only UserAddedRow for it).</summary>
+        Private Sub DataGridView1_DefaultValuesNeeded(sender As Object, e As DataGridViewRowEventArgs) Handles DataGridView1.DefaultValuesNeeded, DataGridView1.UserAddedRow
             Dim drv = TryCast(e.Row.DataBoundItem, DataRowView)
-            If drv IsNot Nothing Then PageNavigator1.RaiseDefaultValuesNeeded(drv.Row)
+            If drv Is Nothing OrElse drv.Row Is Started Then Return
+            Started = drv.Row
+            PageNavigator1.RaiseDefaultValuesNeeded(drv.Row)
         End Sub
     End Class
 
