@@ -89,6 +89,14 @@ Public Class CardTests
         Assert.That(Scalar("SELECT Count(*) FROM [КАССА список] WHERE idДокумент = 9"), [Is].EqualTo(0))
     End Sub
 
+    <Test> Public Sub ValueThatDoesNotFitItsColumnIsNotSaved()
+        Dim frm = Card(Of formКассовыеДокументы)("Каталог_КассовыеДокументы", 3)
+        frm.Корсчет.Text = "счет"
+        Assert.That(frm.PageNavigator1.Record_Save(False), [Is].False)
+        Assert.That(Messages.Single, [Does].StartWith("Корсчет: «счет»"))
+        Assert.That(Scalar("SELECT Корсчет FROM [КАССА список] WHERE idДокумент = 3"), [Is].EqualTo(62))
+    End Sub
+
     <Test> Public Sub CompanyCardDefaultsMirrorsAndListsItsContacts()
         Dim frm = Card(Of formКомпании)("Каталог_Компании")
         Assert.That({frm.Фирма.Text, frm.Фирма1.Text, frm.Номер.Text}, [Is].EqualTo({"?", "?", ""}))

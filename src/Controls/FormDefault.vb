@@ -109,7 +109,11 @@ Namespace Controls
                     v = Core.INIT.nz(CType(c, ComboBox).SelectedValue, DBNull.Value)
                 Else
                     v = Core.INIT.nz(c.Text, DBNull.Value)
-                    If col.DataType IsNot GetType(String) AndAlso col.DataType IsNot GetType(Object) AndAlso Not IsDBNull(v) Then v = Convert.ChangeType(v, col.DataType)
+                    Try
+                        If col.DataType IsNot GetType(String) AndAlso col.DataType IsNot GetType(Object) AndAlso Not IsDBNull(v) Then v = Convert.ChangeType(v, col.DataType)
+                    Catch ex As FormatException
+                        Throw New FormatException(col.ColumnName & ": «" & c.Text & "» — " & ex.Message, ex)
+                    End Try
                 End If
                 If Not Record(col).Equals(v) Then Record(col) = v
             Next

@@ -68,7 +68,12 @@ Namespace Controls
         Public Function Record_Save(Optional ByVal Ask As Boolean = True) As Boolean
             Dim frm As FormDefault = Card
             If Ask AndAlso MsgBox("Сохранить запись?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, frm.Text) <> MsgBoxResult.Yes Then Return False
-            frm.ReadControls()
+            Try
+                frm.ReadControls()
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical, frm.Text)
+                Return False
+            End Try
             If frm.Record.RowState = DataRowState.Unchanged Then Return True
             If Not Core.MyAdapter.SaveRow(frm.Record, frm.MenuRow.TableName, frm.MenuRow.KeyField, frm.MenuRow.ConnectionID) Then
                 MsgBox(Core.INIT.ErrorText, MsgBoxStyle.Critical, frm.Text)
