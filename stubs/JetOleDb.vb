@@ -1,8 +1,5 @@
 ' Stand-in for the Microsoft Jet 4.0 OLE DB engine, which does not run here: an ADO.NET provider
 ' that takes Jet connection strings and Jet SQL and hands them on to SQLite (Mono.Data.Sqlite).
-Imports System.Data.Common
-Imports System.Text.RegularExpressions
-Imports Mono.Data.Sqlite
 
 Namespace Microsoft.Jet.OLEDB
     Public NotInheritable Class JetFactory

@@ -2,8 +2,6 @@
 ' that is not to be had here. Documents.Add reads the bookmarks of an RTF template; setting a
 ' bookmark's Range.Text records the value; while Visible, a window lists the template and each
 ' bookmark with its value.
-Imports System.Text.RegularExpressions
-
 Namespace Microsoft.Office.Interop.Word
     Public Enum WdWindowState
         wdWindowStateNormal = 0

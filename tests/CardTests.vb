@@ -1,6 +1,3 @@
-Imports galdelix.Core
-Imports galdelix.Controls
-
 ''' <summary>The record cards, opened as the catalogue opens them.</summary>
 Public Class CardTests
     Inherits DataTest

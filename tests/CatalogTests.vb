@@ -1,6 +1,3 @@
-Imports galdelix.Core
-Imports galdelix.Controls
-
 ''' <summary>The catalogues, opened from the main menu.</summary>
 Public Class CatalogTests
     Inherits DataTest

@@ -1,5 +1,3 @@
-Imports galdelix.Core
-
 ''' <summary>Data access, the Jet stand-in and the cash rules that rest on them.</summary>
 Public Class CoreTests
     Inherits DataTest

@@ -1,6 +1,3 @@
-Imports System.Data.Common
-Imports galdelix.Core
-
 <Assembly: Apartment(Threading.ApartmentState.STA)>
 
 ''' <summary>Fresh databases for each test, and message boxes and dialogs closed as they open.</summary>

@@ -1,5 +1,3 @@
-Imports galdelix.Core
-
 ''' <summary>The reports window with the cash book, and the cash orders printed into Word.</summary>
 Public Class ReportTests
     Inherits DataTest

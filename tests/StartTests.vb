@@ -1,6 +1,3 @@
-Imports galdelix.Core
-Imports galdelix.Controls
-
 ''' <summary>The login, the main menu and DoCmd's commands.</summary>
 Public Class StartTests
     Inherits DataTest

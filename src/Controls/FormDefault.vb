@@ -1,5 +1,3 @@
-Imports System.Data.Common
-
 Namespace Controls
     ''' <summary>
     ''' The record card: a [Menu] row names the table and key column; the card loads the record with
@@ -55,7 +53,7 @@ Namespace Controls
         Public Sub LoadRecord(ByVal key As Object)
             Dim da = New Core.MyAdapter().GetDbDataAdapter("SELECT * FROM [" & MenuRow.TableName & "] WHERE [" & MenuRow.KeyField & "] = ?", CommandType.Text, MenuRow.ConnectionID, True)
             If da Is Nothing Then Return
-            Dim p As DbParameter = da.SelectCommand.CreateParameter()
+            Dim p As Common.DbParameter = da.SelectCommand.CreateParameter()
             p.Value = If(key, DBNull.Value)
             da.SelectCommand.Parameters.Add(p)
             Dim dt As New DataTable(MenuRow.TableName)

@@ -1,5 +1,3 @@
-Imports System.Text.RegularExpressions
-
 Namespace Controls
     ''' <summary>The caption label that a field shows in the column left of it in a TableLayoutPanel.</summary>
     Friend Module FieldCaption
@@ -102,7 +100,7 @@ Namespace Controls
             ForeColor = SystemColors.WindowText
             If Text <> "" AndAlso My_RegularExpression <> "" Then
                 Try
-                    If Not Regex.IsMatch(Text, My_RegularExpression) Then ForeColor = Color.Red
+                    If Not System.Text.RegularExpressions.Regex.IsMatch(Text, My_RegularExpression) Then ForeColor = Color.Red
                 Catch ex As ArgumentException
                 End Try
             End If

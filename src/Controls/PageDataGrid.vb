@@ -1,5 +1,3 @@
-Imports System.Data.Common
-
 Namespace Controls
     ''' <summary>A [Menu] row's table shown a page at a time in a grid, with its navigator.</summary>
     Public Class PageDataGrid
@@ -43,7 +41,7 @@ Namespace Controls
             If Menu Is Nothing Then Return
             Dim pages As Integer = Math.Max(1, CInt(Math.Ceiling(RowCount() / PageSize)))
             Page = Math.Max(0, Math.Min(n, pages - 1))
-            Dim da As DbDataAdapter = New Core.MyAdapter().GetDbDataAdapter("SELECT * FROM [" & Menu.TableName & "]" & If(Filter = "", "", " WHERE " & Filter) & " ORDER BY [" & Menu.KeyField & "]", CommandType.Text, ConnectionID, True)
+            Dim da As Common.DbDataAdapter = New Core.MyAdapter().GetDbDataAdapter("SELECT * FROM [" & Menu.TableName & "]" & If(Filter = "", "", " WHERE " & Filter) & " ORDER BY [" & Menu.KeyField & "]", CommandType.Text, ConnectionID, True)
             If da Is Nothing Then Return
             Dim dt As New DataTable(Menu.TableName)
             da.Fill(Page * PageSize, PageSize, dt)

@@ -1,5 +1,3 @@
-Imports System.Data.Common
-
 Namespace Core
     ''' <summary>A [Reports] row.</summary>
     Public Class Reports
@@ -78,21 +76,21 @@ Namespace Core
     Public Class MyAdapter
         Public CurrentError As String = ""
 
-        Public Shared Function Factory(ByVal ConnectionString As String) As DbProviderFactory
-            Dim b As New DbConnectionStringBuilder With {.ConnectionString = ConnectionString}
-            Return DbProviderFactories.GetFactory(CStr(b("Provider")))
+        Public Shared Function Factory(ByVal ConnectionString As String) As Common.DbProviderFactory
+            Dim b As New Common.DbConnectionStringBuilder With {.ConnectionString = ConnectionString}
+            Return Common.DbProviderFactories.GetFactory(CStr(b("Provider")))
         End Function
 
-        Public Shared Function CreateConnection(ByVal ConnectionString As String) As DbConnection
-            Dim cn As DbConnection = Factory(ConnectionString).CreateConnection()
+        Public Shared Function CreateConnection(ByVal ConnectionString As String) As Common.DbConnection
+            Dim cn As Common.DbConnection = Factory(ConnectionString).CreateConnection()
             cn.ConnectionString = ConnectionString
             Return cn
         End Function
 
-        Public Function GetDbDataAdapter(ByVal SQL As String, ByVal CommandType1 As CommandType, ByVal ConnectionID As Integer, Optional ByVal ShowError As Boolean = False) As DbDataAdapter
+        Public Function GetDbDataAdapter(ByVal SQL As String, ByVal CommandType1 As CommandType, ByVal ConnectionID As Integer, Optional ByVal ShowError As Boolean = False) As Common.DbDataAdapter
             Try
-                Dim cn As DbConnection = CreateConnection(INIT.ConnectionString(ConnectionID).ConnectionString)
-                Dim da As DbDataAdapter = Factory(cn.ConnectionString).CreateDataAdapter()
+                Dim cn As Common.DbConnection = CreateConnection(INIT.ConnectionString(ConnectionID).ConnectionString)
+                Dim da As Common.DbDataAdapter = Factory(cn.ConnectionString).CreateDataAdapter()
                 da.SelectCommand = cn.CreateCommand()
                 da.SelectCommand.CommandText = SQL
                 da.SelectCommand.CommandType = CommandType1
@@ -112,12 +110,12 @@ Namespace Core
         ''' </summary>
         Public Shared Function SaveRow(ByVal row As DataRow, ByVal Table As String, ByVal KeyField As String, ByVal ConnectionID As Integer) As Boolean
             Try
-                Using cn As DbConnection = CreateConnection(INIT.ConnectionString(ConnectionID).ConnectionString)
+                Using cn As Common.DbConnection = CreateConnection(INIT.ConnectionString(ConnectionID).ConnectionString)
                     cn.Open()
-                    Dim cmd As DbCommand = cn.CreateCommand()
+                    Dim cmd As Common.DbCommand = cn.CreateCommand()
                     Dim cols = row.Table.Columns.Cast(Of DataColumn).Where(Function(c) c.ColumnName <> KeyField).ToList
                     Dim add = Sub(v As Object)
-                                  Dim p As DbParameter = cmd.CreateParameter()
+                                  Dim p As Common.DbParameter = cmd.CreateParameter()
                                   p.Value = v
                                   cmd.Parameters.Add(p)
                               End Sub

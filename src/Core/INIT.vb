@@ -1,6 +1,3 @@
-Imports System.Configuration
-Imports System.Data.Common
-
 Namespace Core
     ''' <summary>
     ''' The program's configuration (connections, menu, reports) and its shared data look-ups.
@@ -19,9 +16,9 @@ Namespace Core
         Friend Shared Function ConfigTable(ByVal name As String) As DataTable
             If Config Is Nothing Then
                 Dim ds As New DataSet
-                Using cn As DbConnection = MyAdapter.CreateConnection(My.Settings.Config_InterfaceConnectionString)
+                Using cn As Common.DbConnection = MyAdapter.CreateConnection(My.Settings.Config_InterfaceConnectionString)
                     For Each t In {"Connections", "Menu", "Reports"}
-                        Dim da As DbDataAdapter = MyAdapter.Factory(cn.ConnectionString).CreateDataAdapter()
+                        Dim da As Common.DbDataAdapter = MyAdapter.Factory(cn.ConnectionString).CreateDataAdapter()
                         da.SelectCommand = cn.CreateCommand()
                         da.SelectCommand.CommandText = "SELECT * FROM [" & t & "]"
                         da.Fill(ds, t)
@@ -32,17 +29,17 @@ Namespace Core
             Return Config.Tables(name)
         End Function
 
-        Public Shared Function ConnectionString(ByVal ConnectionID As Integer) As ConnectionStringSettings
+        Public Shared Function ConnectionString(ByVal ConnectionID As Integer) As Configuration.ConnectionStringSettings
             If ConnectionID = -1 Then ConnectionID = LoginConnectionID
             For Each r As DataRow In ConfigTable("Connections").Rows
-                If r("ConnectionID") = ConnectionID Then Return New ConnectionStringSettings(r("ConnectionName"), r("ConnectionString"))
+                If r("ConnectionID") = ConnectionID Then Return New Configuration.ConnectionStringSettings(r("ConnectionName"), r("ConnectionString"))
             Next
             Return Nothing
         End Function
 
         Public Shared Function GetDataset(ByVal SQL As String, Optional ByVal CommandType1 As CommandType = CommandType.Text, Optional ByVal ConnectionID As Integer = -1) As DataSet
             Try
-                Dim da As DbDataAdapter = New MyAdapter().GetDbDataAdapter(SQL, CommandType1, ConnectionID, False)
+                Dim da As Common.DbDataAdapter = New MyAdapter().GetDbDataAdapter(SQL, CommandType1, ConnectionID, False)
                 If da Is Nothing Then Return Nothing
                 Dim ds As New DataSet
                 da.Fill(ds)
