@@ -35,8 +35,8 @@ Public Class DoCmd
                     If fls.Count <> 0 Then
                         ' With several matches, the first file GetFiles returns is the one
                         ' started, using its associated program (Mono's shell execute does not
-                        ' reach the desktop opener, so it is named).
-                        System.Diagnostics.Process.Start("xdg-open", """" & fls(0) & """")
+                        ' reach the desktop opener, so it is named, with the path in its form).
+                        System.Diagnostics.Process.Start("xdg-open", """" & fls(0).Replace("\", IO.Path.DirectorySeparatorChar) & """")
                     Else
                         MsgBox("Программа не найдена!", MsgBoxStyle.Critical, "Администратор")
                     End If

@@ -30,6 +30,15 @@ Public Class ReportTests
         Assert.That(Messages, [Is].Empty)
     End Sub
 
+    <Test> Public Sub CashBookButtonOpensTheDocumentsDay()
+        Dim document = Card(Of formКассовыеДокументы)("Каталог_КассовыеДокументы", 4)
+        document.ButtonBook.PerformClick()
+        Pump()
+        Dim frm = Report()
+        Assert.That({frm.Filter_Date1.Value, frm.Filter_Date2.Value}, [Is].EqualTo({New Date(2026, 12, 3), New Date(2026, 12, 3)}))
+        Assert.That(Rows(frm), [Is].EqualTo({"4:8734,56/3"}))
+    End Sub
+
     <Test> Public Sub ExportWritesTheReportsRowsToTheTempFolder()
         DoCmd.Run("Reports")
         Pump()
