@@ -83,6 +83,9 @@ Public Class CoreTests
         MyAdapter.SaveRow(added, "SUPPORT", "idSupport", -1)
         Assert.That(INIT.Dlookup("SELECT idSupport, Тема FROM [SUPPORT] ORDER BY idSupport", -1).Rows.Cast(Of DataRow).Select(Function(r) r(1)),
                     [Is].EqualTo({"Изменена", "Проверить шаблоны ордеров", "Перенести старые документы"}))
-        Assert.That(MyAdapter.SaveRow(added.Table.NewRow, "Нет", "id", -1) OrElse True)
+        Dim bad = dt.NewRow
+        dt.Rows.Add(bad)
+        Assert.That(MyAdapter.SaveRow(bad, "Нет такой таблицы", "idSupport", -1), [Is].False)
+        Assert.That(INIT.ErrorText, [Does].Contain("Нет такой таблицы"))
     End Sub
 End Class

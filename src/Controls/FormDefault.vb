@@ -34,7 +34,6 @@ Namespace Controls
             For Each c As MyComboBox In FieldControls().OfType(Of MyComboBox)()
                 c.FillList()
             Next
-            If Record Is Nothing AndAlso MenuRow IsNot Nothing Then LoadRecord(Nothing)
             ShowRecord()
             MyBase.OnLoad(e)
         End Sub
