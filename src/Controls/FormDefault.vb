@@ -11,7 +11,7 @@ Namespace Controls
         Public MenuRow As Core.Menus
         ''' <summary>The record shown; a new record is an added row.</summary>
         Public Record As DataRow
-        Protected WithEvents TopStrip As New ToolStrip
+        Private ReadOnly TopStrip As New ToolStrip
         Private WithEvents ReportButton As New ToolStripButton("Кассовая книга") With {.Name = "Report"}
 
         Public Sub New()
