@@ -18,13 +18,52 @@ Public Class StartTests
         login.Databases.SelectedIndex = 0
         login.ButtonOK.PerformClick() : Pump()
         Assert.That(INIT.LoginConnectionID, [Is].EqualTo(1))
-        Global.galdelix.My.MySettings.Default.Save()
-        Assert.That(New Global.galdelix.My.MySettings().DatabaseName, [Is].EqualTo("Кассовая книга"), "saved for the next start")
         Assert.That(login.IsDisposed, [Is].True)
         Assert.That(Application.OpenForms.OfType(Of MyForm_Menu).Single.Controls(0).Controls.Count, [Is].EqualTo(13))
-        Dim again As New formLogin
-        again.Show() : Pump()
-        Assert.That(again.Databases.Text, [Is].EqualTo("Кассовая книга"), "the choice is preselected")
+        Dim home = IO.Path.Combine(IO.Path.GetTempPath, "galdelix-" & Guid.NewGuid.ToString("N"))
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", home)
+        Try
+            Assert.That({Start(True), Start(False)}, [Is].EqualTo({"", "Кассовая книга"}), "the choice is preselected on the next start")
+        Finally
+            Environment.SetEnvironmentVariable("XDG_DATA_HOME", Nothing)
+            IO.Directory.Delete(home, True)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Runs the program itself, in a domain of its own, to its login; gives the database preselected
+    ''' there, then chooses the first one and closes the main menu (the exit saves the settings), or
+    ''' closes the login.
+    ''' </summary>
+    Private Shared Function Start(ByVal choose As Boolean) As String
+        Dim exe = GetType(INIT).Assembly.Location
+        Dim run = AppDomain.CreateDomain("galdelix", Nothing, New AppDomainSetup With {.ApplicationBase = IO.Path.GetDirectoryName(exe), .ConfigurationFile = exe & ".config"})
+        Try
+            run.SetData("DataDirectory", AppDomain.CurrentDomain.GetData("DataDirectory"))
+            run.SetData("Choose", choose)
+            run.DoCallBack(AddressOf DriveLogin)
+            run.ExecuteAssembly(exe)
+            Return run.GetData("Shown")
+        Finally
+            AppDomain.Unload(run)
+        End Try
+    End Function
+
+    Private Shared Sub DriveLogin()
+        AddHandler Application.Idle,
+            Sub()
+                Dim menu = Application.OpenForms.OfType(Of MyForm_Menu).FirstOrDefault
+                If menu IsNot Nothing Then menu.Close() : Return
+                Dim login = Application.OpenForms.OfType(Of formLogin).FirstOrDefault
+                If login Is Nothing OrElse Not login.Visible OrElse AppDomain.CurrentDomain.GetData("Shown") IsNot Nothing Then Return
+                AppDomain.CurrentDomain.SetData("Shown", login.Databases.Text)
+                If AppDomain.CurrentDomain.GetData("Choose") Then
+                    login.Databases.SelectedIndex = 0
+                    login.ButtonOK.PerformClick()
+                Else
+                    login.Close()
+                End If
+            End Sub
     End Sub
 
     <Test> Public Sub MenuButtonOpensItsCatalogue()
