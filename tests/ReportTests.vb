@@ -103,7 +103,7 @@ Public Class ReportTests
         Assert.That(windows.Length, [Is].EqualTo(3))
         Assert.That(windows(0) & windows(1), [Does].Not.Contain("Nдок: 2").And.Contain("Приходный"))
         Assert.That(windows.Take(2).All(Function(w) w.Contains("Nдок: 3") AndAlso w.Contains("Сумма1: 1234-56")), [Is].True)
-        Assert.That(windows(2), [Does].Contain("Расходный кассовый ордер.rtf").And.Contain("Nдок: 2").And.Contain("Сумма2: 2500-00").And.Contain("без НДС"))
+        Assert.That(windows(2), [Does].Contain("Расходный кассовый ордер.rtf").And.Contain("Nдок: 2").And.Contain("Сумма2: 2500-00").And.Contain("без НДС").And.Contain("Паспорт: 4510 123456"))
         Assert.That(Messages, [Is].Empty)
     End Sub
 
