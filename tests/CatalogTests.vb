@@ -52,6 +52,28 @@ Public Class CatalogTests
         Assert.That(started.Single.RowState, [Is].EqualTo(DataRowState.Added))
     End Sub
 
+    <Test> Public Sub DeletingTheLastRowOfAPageRemovesOnlyThatRow()
+        Dim grid = Catalog("Каталог_SUPPORT")
+        grid.PageSize = 2
+        grid.ShowPage(0)
+        grid.DataGridView1.CurrentCell = grid.DataGridView1.Rows(1).Cells(1)
+        Click(grid, "Delete")
+        Assert.That(INIT.Dlookup("SELECT idSupport FROM [SUPPORT] ORDER BY idSupport", -1).Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray, [Is].EqualTo({1, 3}))
+        Assert.That(Column(grid, "idSupport"), [Is].EqualTo({"1", "3"}), "the page as the table holds it")
+        grid.DataGridView1.CurrentCell = grid.DataGridView1.Rows(0).Cells(1)
+        grid.DataGridView1.CurrentCell = grid.DataGridView1.Rows(1).Cells(2)
+        Pump()
+    End Sub
+
+    <Test> Public Sub ARowStartedButLeftEmptyIsNotSaved()
+        Dim grid = Catalog("Каталог_SUPPORT")
+        Click(grid, "New")
+        grid.DataGridView1.CurrentCell = grid.DataGridView1.Rows(grid.DataGridView1.Rows.Count - 1).Cells(2)
+        Pump()
+        Click(grid, "Save")
+        Assert.That(Scalar("SELECT Count(*) FROM [SUPPORT]"), [Is].EqualTo(3))
+    End Sub
+
     <Test> Public Sub SupportRowsAreColouredByStatus()
         Dim grid = Catalog("Каталог_SUPPORT")
         Dim colours = grid.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(

@@ -3,7 +3,8 @@ Namespace Controls
     Public Class PageDataGrid
         Inherits UserControl
 
-        Public WithEvents DataGridView1 As New DataGridView With {.Dock = DockStyle.Fill, .SelectionMode = DataGridViewSelectionMode.FullRowSelect}
+        ''' <summary>Rows are added with New: Mono's grid starts a row whenever its new-row line is entered, and ends the program when one typed into is left.</summary>
+        Public WithEvents DataGridView1 As New DataGridView With {.Dock = DockStyle.Fill, .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .AllowUserToAddRows = False}
         Public WithEvents PageNavigator1 As New PageNavigator With {.Dock = DockStyle.Bottom, .AutoSize = True}
         Public PageSize As Integer = 20
         Public Page As Integer
@@ -25,7 +26,6 @@ Namespace Controls
             Me.Filter = Filter
             Me.ConnectionID = ConnectionID
             DataGridView1.ReadOnly = [ReadOnly]
-            DataGridView1.AllowUserToAddRows = Not [ReadOnly]
             PageNavigator1.Pager_Exists = Pager
             If Not Pager Then PageSize = Integer.MaxValue
             ShowPage(0)
@@ -55,11 +55,12 @@ Namespace Controls
             End Get
         End Property
 
-        ''' <summary>Writes the rows added, changed or deleted in the grid.</summary>
+        ''' <summary>Writes the rows added, changed or deleted in the grid; a row started and left empty is not written.</summary>
         Public Function SaveRows() As Boolean
             DataGridView1.EndEdit()
             BindingContext(Table).EndCurrentEdit()
             For Each r As DataRow In Table.Select("", "", DataViewRowState.Added Or DataViewRowState.ModifiedCurrent Or DataViewRowState.Deleted)
+                If r.RowState = DataRowState.Added AndAlso r.ItemArray.All(Function(v) Core.INIT.nz(v, Nothing) Is Nothing) Then Continue For
                 If Not Core.MyAdapter.SaveRow(r, Menu.TableName, Menu.KeyField, ConnectionID) Then
                     MsgBox(Core.INIT.ErrorText, MsgBoxStyle.Critical, Menu.Caption)
                     Return False
@@ -81,7 +82,7 @@ Namespace Controls
             Dim row = DataGridView1.CurrentRow
             If row Is Nothing OrElse row.IsNewRow Then Return
             CType(row.DataBoundItem, DataRowView).Row.Delete()
-            SaveRows()
+            If SaveRows() Then ShowPage(Page)
         End Sub
 
         ''' <summary>Opens the key's record (Nothing: a new one) in the menu row's card; False when it has none.</summary>
@@ -95,16 +96,6 @@ Namespace Controls
         Private Sub DataGridView1_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
             If e.RowIndex < 0 OrElse DataGridView1.Rows(e.RowIndex).IsNewRow Then Return
             OpenCard(CType(DataGridView1.Rows(e.RowIndex).DataBoundItem, DataRowView).Row(Menu.KeyField))
-        End Sub
-
-        Private Started As DataRow
-
-        ''' <summary>A row the user starts, once (Mono raises only UserAddedRow for it).</summary>
-        Private Sub DataGridView1_DefaultValuesNeeded(sender As Object, e As DataGridViewRowEventArgs) Handles DataGridView1.DefaultValuesNeeded, DataGridView1.UserAddedRow
-            Dim drv = TryCast(e.Row.DataBoundItem, DataRowView)
-            If drv Is Nothing OrElse drv.Row Is Started Then Return
-            Started = drv.Row
-            PageNavigator1.RaiseDefaultValuesNeeded(drv.Row)
         End Sub
     End Class
 
