@@ -66,15 +66,10 @@ Public Class CardTests
         frm.Сумма.Text = "777"
         Click(frm.PageNavigator1, "Save")
         Assert.That(frm.idДокумент.Text, [Is].EqualTo("9"))
-        Assert.That(Scalar("SELECT Сумма || '/' || NДок || '/' || Кассир FROM [КАССА список] WHERE idДокумент = 9"), [Is].EqualTo("777/9/Иванова И.И."))
+        Assert.That(Scalar("SELECT Сумма || '/' || NДок || '/' || Кассир || '/' || Дата FROM [КАССА список] WHERE idДокумент = 9"), [Is].EqualTo("777/9/Иванова И.И./" & Now.ToString("yyyy-MM-dd 00:00:00")))
         frm.Сумма.Text = "778"
         Click(frm.PageNavigator1, "Save")
         Assert.That(Scalar("SELECT Count(*) || '/' || Max(Сумма) FROM [КАССА список] WHERE NДок = 9"), [Is].EqualTo("1/778"))
-
-        Click(frm.PageNavigator1, "Previous")
-        Assert.That(frm.Nдок.Text, [Is].EqualTo("8"))
-        Click(frm.PageNavigator1, "Next")
-        Assert.That(frm.Nдок.Text, [Is].EqualTo("9"))
 
         Click(frm.PageNavigator1, "New")
         Dim fresh = Application.OpenForms.OfType(Of formКассовыеДокументы).Last
@@ -84,6 +79,28 @@ Public Class CardTests
         Click(frm.PageNavigator1, "Delete")
         Assert.That(Messages, [Is].EqualTo({"Удалить запись?"}))
         Assert.That(Scalar("SELECT Count(*) FROM [КАССА список] WHERE idДокумент = 9"), [Is].EqualTo(0))
+    End Sub
+
+    <Test> Public Sub BrowsingShowsEachRecordAsAFreshCardDoes()
+        Dim expense = Card(Of formКассовыеДокументы)("Каталог_КассовыеДокументы", 2)
+        Click(expense.PageNavigator1, "Next")
+        Dim receipt = Application.OpenForms.OfType(Of formКассовыеДокументы).Single
+        Assert.That({receipt.Nдок.Text, receipt.Назначение.My_Caption, receipt.ButtonDocument.Text, receipt.Кассир.Text}, [Is].EqualTo({"3", "Принято от:", "Приходный кассовый ордер", "Иванова И.И."}))
+        Assert.That(receipt.Паспорт.Visible, [Is].False)
+        Click(receipt.PageNavigator1, "Previous")
+        Assert.That(Application.OpenForms.OfType(Of formКассовыеДокументы).Single.Назначение.My_Caption, [Is].EqualTo("Выдать:"))
+    End Sub
+
+    <Test> Public Sub EmptyDatesStayEmptyUnlessTheUserSetsThem()
+        Dim frm = Card(Of formСотрудники)("Каталог_Сотрудники", 2)
+        Click(frm.PageNavigator1, "Next")
+        frm = Application.OpenForms.OfType(Of formСотрудники).Single
+        frm.Отчество.Text = "Иванович"
+        Click(frm.PageNavigator1, "Save")
+        Assert.That(Scalar("SELECT Отчество || '/' || Coalesce(псДата, 'пусто') || '/' || Coalesce(ДатаРождения, 'пусто') FROM [СОТРУДНИКИ] WHERE idКонтЛицо = 3"), [Is].EqualTo("Иванович/пусто/пусто"))
+        frm.ДатаРождения.Value = New Date(1990, 1, 2)
+        Click(frm.PageNavigator1, "Save")
+        Assert.That(Scalar("SELECT Coalesce(псДата, 'пусто') || '/' || ДатаРождения FROM [СОТРУДНИКИ] WHERE idКонтЛицо = 3"), [Is].EqualTo("пусто/1990-01-02 00:00:00"))
     End Sub
 
     <Test> Public Sub ValueThatDoesNotFitItsColumnIsNotSaved()

@@ -11,6 +11,8 @@ Namespace Controls
         Public MenuRow As Core.Menus
         ''' <summary>The record shown; a new record is an added row.</summary>
         Public Record As DataRow
+        ''' <summary>Date pickers whose column is empty in the record and that nobody has set since: saved empty.</summary>
+        Private ReadOnly EmptyDates As New List(Of DateTimePicker)
         Private ReadOnly TopStrip As New ToolStrip
         Private WithEvents ReportButton As New ToolStripButton("Кассовая книга") With {.Name = "Report"}
 
@@ -75,7 +77,12 @@ Namespace Controls
                     If TypeOf c Is CheckBox Then
                         CType(c, CheckBox).Checked = Core.INIT.nz(v, False)
                     ElseIf TypeOf c Is DateTimePicker Then
-                        If Not IsDBNull(v) Then CType(c, DateTimePicker).Value = v
+                        If Not IsDBNull(v) Then
+                            CType(c, DateTimePicker).Value = v
+                        ElseIf Not EmptyDates.Contains(c) Then
+                            EmptyDates.Add(c)
+                            AddHandler CType(c, DateTimePicker).ValueChanged, Sub(sender, e) EmptyDates.Remove(sender)
+                        End If
                     ElseIf TypeOf c Is MyComboBox AndAlso CType(c, ComboBox).DataSource IsNot Nothing Then
                         CType(c, MyComboBox).SetValue(v)
                     Else
@@ -101,7 +108,7 @@ Namespace Controls
                 If TypeOf c Is CheckBox Then
                     v = CType(c, CheckBox).Checked
                 ElseIf TypeOf c Is DateTimePicker Then
-                    v = CType(c, DateTimePicker).Value
+                    v = If(EmptyDates.Contains(c), DBNull.Value, CType(c, DateTimePicker).Value)
                 ElseIf TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DataSource IsNot Nothing Then
                     v = Core.INIT.nz(CType(c, ComboBox).SelectedValue, DBNull.Value)
                 Else

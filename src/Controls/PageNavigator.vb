@@ -92,7 +92,7 @@ Namespace Controls
             If Core.MyAdapter.SaveRow(frm.Record, frm.MenuRow.TableName, frm.MenuRow.KeyField, frm.MenuRow.ConnectionID) Then frm.Close() Else MsgBox(Core.INIT.ErrorText, MsgBoxStyle.Critical, frm.Text)
         End Sub
 
-        ''' <summary>Shows the record with the next smaller ("&lt;") or larger ("&gt;") key.</summary>
+        ''' <summary>Shows the record with the next smaller ("&lt;") or larger ("&gt;") key in a fresh card, as New does.</summary>
         Private Sub Record_Move(ByVal direction As String)
             Dim frm As FormDefault = Card
             If Not Pager_Exists OrElse frm.Record.RowState = DataRowState.Added Then Return
@@ -104,8 +104,8 @@ Namespace Controls
             Dim dt As New DataTable
             da.Fill(dt)
             If IsDBNull(dt.Rows(0)(0)) Then Return
-            frm.LoadRecord(dt.Rows(0)(0))
-            frm.ShowRecord()
+            CType(Activator.CreateInstance(frm.GetType), FormDefault).Open(m, dt.Rows(0)(0))
+            frm.Close()
         End Sub
     End Class
 End Namespace
