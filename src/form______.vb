@@ -32,6 +32,8 @@ Public Class formОтчеты
                 Me.КАССА_названияTableAdapter.Connection.ConnectionString = ConnectionString0
             End If
             Me.КАССА_названияTableAdapter.Fill(Me.ReportsApp_DataSet.КАССА_названия)
+            ' Under Mono a desk box that is already shown does not follow the list's position on its own.
+            If Me.Filter_idКасса.IsHandleCreated Then Me.Filter_idКасса.SelectedIndex = Me.КАССАНазванияBindingSource.Position
             ' Hashtable.Add throws on a duplicate ReportID. The catch then shows the error and the
             ' combo is not rebound.
             ReportsList.Clear()
@@ -182,9 +184,10 @@ Public Class formОтчеты
     Public CurrentReportID As Integer = -1
     Private Sub MyReportID_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyReportID.SelectedIndexChanged, Filter_idКасса.SelectedIndexChanged
         If Me.Visible = False Then Exit Sub
-        ' With nothing selected the value converts to 0, and OpenReport then exits.
+        ' With nothing selected the value converts to 0, and OpenReport then exits. A report
+        ' chosen in the list opens over all dates; a desk or date chosen keeps the pickers' dates.
         Dim id1 As Integer = MyReportID.SelectedValue
-        OpenReport(id1)
+        If sender Is MyReportID Then OpenReport(id1) Else OpenReport(id1, Filter_Date1.Value, Filter_Date2.Value)
     End Sub
 
     ''' <summary>

@@ -25,8 +25,21 @@ Public Class ReportTests
 
         frm.Filter_idКасса.SelectedValue = 2
         Pump()
-        Assert.That({frm.Filter_Date1.Value, frm.Filter_Date2.Value}, [Is].EqualTo({New Date(2026, 12, 1), New Date(2026, 12, 5)}))
+        Assert.That({frm.Filter_Date1.Value, frm.Filter_Date2.Value}, [Is].EqualTo({New Date(2026, 12, 2), New Date(2026, 12, 4)}), "the dates stay")
         Assert.That(Rows(frm), [Is].EqualTo({"5:0/1", "6:5000/2"}))
+        Assert.That(Messages, [Is].Empty)
+    End Sub
+
+    <Test> Public Sub ReportsWindowShowsTheDeskAndDatesItsBoxesHold()
+        MyForm_Menu.OpenMenu(Menus.Find("Отчеты"))
+        Pump()
+        Dim frm = Report()
+        Assert.That(frm.Filter_idКасса.Text, [Is].EqualTo("Основная касса"))
+        Assert.That(Rows(frm), [Is].EqualTo({"1:0/1", "2:10000/0", "3:7500/2", "4:8734,56/3", "7:/", "8:8434,56/4"}))
+        frm.Filter_Date1.Value = New Date(2026, 12, 3)
+        frm.Filter_Date2.Value = New Date(2026, 12, 4)
+        Pump()
+        Assert.That(Rows(frm), [Is].EqualTo({"4:8734,56/3", "7:/"}))
         Assert.That(Messages, [Is].Empty)
     End Sub
 
