@@ -76,7 +76,7 @@ Public Class CatalogTests
 
     <Test> Public Sub SupportRowsAreColouredByStatus()
         Dim grid = Catalog("Каталог_SUPPORT")
-        Dim colours = grid.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(
+        Dim colours = grid.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(
             Function(r)
                 Dim shown = r.Cells(0).FormattedValue
                 Return r.DefaultCellStyle.ForeColor

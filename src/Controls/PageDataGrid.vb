@@ -80,7 +80,7 @@ Namespace Controls
 
         Public Sub DeleteRow()
             Dim row = DataGridView1.CurrentRow
-            If row Is Nothing OrElse row.IsNewRow Then Return
+            If row Is Nothing Then Return
             CType(row.DataBoundItem, DataRowView).Row.Delete()
             If SaveRows() Then ShowPage(Page)
         End Sub
@@ -94,7 +94,7 @@ Namespace Controls
         End Function
 
         Private Sub DataGridView1_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
-            If e.RowIndex < 0 OrElse DataGridView1.Rows(e.RowIndex).IsNewRow Then Return
+            If e.RowIndex < 0 Then Return
             OpenCard(CType(DataGridView1.Rows(e.RowIndex).DataBoundItem, DataRowView).Row(Menu.KeyField))
         End Sub
     End Class
