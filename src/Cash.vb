@@ -43,7 +43,7 @@ Public Class Cash
     ''' </summary>
     ''' <returns>Сумма</returns>
     ''' <remarks></remarks>
-    Public Shared Function Dlookup(ByVal Date1 As DateTime) As Double
+    Public Shared Function Dlookup(ByVal Date1 As DateTime, ByVal idКасса As Integer) As Double
         Dlookup = 0
         Try
             ' The backslashes keep a literal slash whatever the culture's date separator. The
@@ -52,8 +52,8 @@ Public Class Cash
             Dim d As String = Format(Date1, "#MM\/dd\/yyyy#")
             ' The strict "<" leaves rows dated Date1 itself out, so the result is the balance
             ' before that date. Rows with negative idТипДок subtract. Receipts 100 and 50 and one
-            ' expense of 30 give 120.
-            Dim oDataSet = INIT.GetDataset(String.Format("SELECT Sum(IIF([idТипДок]<0,-1,1)*[КАССА список].Сумма) AS Summa FROM [КАССА список] WHERE ((([КАССА список].Дата)<{0}))", d), CommandType.Text, ConnectionID())
+            ' expense of 30 give 120. As in РасчетСальдо, only the desk's switched-on rows count.
+            Dim oDataSet = INIT.GetDataset(String.Format("SELECT Sum(IIF([idТипДок]<0,-1,1)*[КАССА список].Сумма) AS Summa FROM [КАССА список] WHERE ((([КАССА список].Дата)<{0})) AND [idКасса]=? AND [Вкл]", d), CommandType.Text, ConnectionID(), {idКасса})
             ' Sum over no earlier rows still returns one row holding Null, so the row-count check
             ' does not catch that case.
             If (oDataSet IsNot Nothing) AndAlso (oDataSet.Tables.Count > 0) AndAlso (oDataSet.Tables(0).Rows.Count > 0) Then

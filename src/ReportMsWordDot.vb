@@ -59,7 +59,8 @@ Public Class ReportMsWordDot
             If myData IsNot Nothing Then 'проверка на null (если при чтении SQL произошла ошибка)
                 Dim fName As String 'fieldName, bookMarkName
                 For Each myRow As DataRow In myData.Rows
-                    For Each book In appWord.ActiveDocument.Bookmarks
+                    ' Word deletes a bookmark whose text is written, so a copy of the list is walked.
+                    For Each book In appWord.ActiveDocument.Bookmarks.Cast(Of Word.Bookmark).ToList
                         fName = book.name.ToString
                         ' A field shown twice uses bookmarks with the suffix 1 or 2, so Сумма1 and
                         ' Сумма2 both read column Сумма. Any bookmark name ending in 1 or 2 loses

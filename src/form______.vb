@@ -136,6 +136,7 @@ Public Class formОтчеты
             End If
             If ds.Tables.Count = 0 Then
                 MsgBox("Нет данных. Проверьте соединение и запрос: " & SQL & "." & INIT.ErrorText, MsgBoxStyle.Critical, "Form_OpenReports.LoadForumData")
+                Return Nothing
             End If
             LoadReportData = ds.Tables(0)
         Catch ex As Exception
@@ -209,7 +210,7 @@ Public Class formОтчеты
         ' form is visible.
         If Me.MyReportID.SelectedValue <> ReportID Then
             Me.MyReportID.Text = ReportData1.ParamCaption
-            Me.MyReportID.SelectedValue = ReportID
+            Me.MyReportID.SelectedValue = CStr(ReportID)
         End If
         If Date1 <= #12:00:00 AM# Then
             Me.Filter_Date1.Value = INIT.DMin("Дата", "КАССА список", Cash.ConnectionID())
@@ -248,8 +249,8 @@ Public Class formОтчеты
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", LoadReportData(ReportID)))
             AddHandler ReportViewer1.LocalReport.SubreportProcessing, AddressOf Me.LocalReport_SubreportProcessingForum
 
-            If Dataset_Subreport(0) IsNot Nothing Then Dataset_Subreport(0).Dispose()
-            If Dataset_Subreport(1) IsNot Nothing Then Dataset_Subreport(1).Dispose()
+            If Dataset_Subreport(0) IsNot Nothing Then Dataset_Subreport(0).Dispose() : Dataset_Subreport(0) = Nothing
+            If Dataset_Subreport(1) IsNot Nothing Then Dataset_Subreport(1).Dispose() : Dataset_Subreport(1) = Nothing
         Else
             MyReportID.Text = "[Выберите отчет]"
             Exit Sub

@@ -20,8 +20,8 @@ Partial Public Class formСотрудники
 
         If added = 0 AndAlso ФИО.Text.Length > 2 Then
 
-            ' Takes the first two characters of ФИО, e.g. "Abc Def" gives "A\b".
-            Dim initials As String = ФИО.Text.Substring(0, 1) + "\" + ФИО.Text.Substring(1, 1)
+            ' Takes the first letters of the surname and the first name, e.g. "Abc Def" gives "A\D".
+            Dim initials As String = ФИО.Text.Substring(0, 1) + "\" + Mid(Имя.Text, 1, 1)
             Категория.Items.Add(initials)
             added = 1
 

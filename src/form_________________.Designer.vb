@@ -201,7 +201,7 @@ Partial Class formКассовыеДокументы
         Me.Сумма.My_FormatType = galdelix.Controls.MyTextbox.FormatType.Number
         Me.Сумма.My_IsMultiselect = False
         Me.Сумма.My_Name = "Сумма"
-        Me.Сумма.My_RegularExpression = "^([0-9-\.\,]{0,16}|([0-9]{0,16})$"
+        Me.Сумма.My_RegularExpression = "^([0-9-\.\,]{0,16}|([0-9]{0,16}))$"
         Me.Сумма.My_SQL = ""
         Me.Сумма.My_WaterMarkColor = System.Drawing.Color.Gray
         Me.Сумма.My_WaterMarkText = ""

@@ -84,13 +84,13 @@ Public Class formКассовыеДокументы
 
     Private Sub idФирма_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles idФирма.SelectionChangeCommitted
         ШифрАУ.Text = INIT.nz(idФирма.SelectedValue, "")
-        Назначение.Text = INIT.nz(idФирма.SelectedText, "")
+        ' Clearing the contact raises idКонтЛицо_TextChanged, which rewrites Назначение while the
+        ' form is visible, so it comes before the company's name is put there.
+        Me.idКонтЛицо.Text = ""
+        Назначение.Text = INIT.nz(idФирма.Text, "")
         If (ШифрАУ.Text = "0") Then
             ШифрАУ.Text = ""
         End If
-        ' Clearing the contact raises idКонтЛицо_TextChanged, which rewrites Назначение while the
-        ' form is visible.
-        Me.idКонтЛицо.Text = ""
     End Sub
 
 

@@ -42,9 +42,13 @@ Public Class CardTests
         Assert.That({frm.ButtonDocument.Text, frm.Назначение.My_Caption}, [Is].EqualTo({"Расходный кассовый ордер", "Выдать:"}))
         Assert.That(frm.Паспорт.Visible, [Is].True)
 
+        Raise(frm.idКонтЛицо, "OnEnter")
+        frm.idКонтЛицо.SelectedValue = 2
+        Raise(frm, "idКонтЛицо_SelectionChangeCommitted")
+        Assert.That(frm.Назначение.Text, [Is].EqualTo("Кузнецова Анна"))
         frm.idФирма.SelectedValue = 2
         Raise(frm, "idФирма_SelectionChangeCommitted")
-        Assert.That(frm.ШифрАУ.Text, [Is].EqualTo("2"))
+        Assert.That({frm.ШифрАУ.Text, frm.Назначение.Text, frm.idКонтЛицо.Text}, [Is].EqualTo({"2", "ЗАО Ромашка", ""}))
 
         Raise(frm.idПример, "OnEnter")
         Dim templates = CType(frm.idПример.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("Описание").ToString)
@@ -134,7 +138,7 @@ Public Class CardTests
         frm.Имя.Text = "Иван"
         Assert.That(frm.ФИО.Text, [Is].EqualTo("Лебедев Иван"))
         Raise(frm, "Категория_Enter")
-        Assert.That(frm.Категория.Items.Cast(Of String), [Is].EqualTo({"Л\е"}))
+        Assert.That(frm.Категория.Items.Cast(Of String), [Is].EqualTo({"Л\И"}))
     End Sub
 
     <Test> Public Sub CashBookAndTemplateCardsAreEditedAndSaved()
@@ -180,6 +184,9 @@ Public Class CardTests
         Dim doc = Card(Of formКассовыеДокументы)("Каталог_КассовыеДокументы")
         doc.Сумма.Text = "1234,5"
         Leave(doc.Сумма)
-        Assert.That(doc.Сумма.Text, [Is].EqualTo("1" & ChrW(160) & "234,50"))
+        Assert.That({doc.Сумма.Text, doc.Сумма.ForeColor = Color.Red}, [Is].EqualTo({"1" & ChrW(160) & "234,50", False}))
+        doc.Сумма.Text = "12345678901234567"
+        Leave(doc.Сумма)
+        Assert.That(doc.Сумма.ForeColor, [Is].EqualTo(Color.Red), "more than 16 digits")
     End Sub
 End Class

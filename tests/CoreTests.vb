@@ -17,8 +17,10 @@ Public Class CoreTests
         Document(50, 50, "2026-01-11 00:00:00")
         Document(-50, 30, "2026-01-12 00:00:00")
         Document(50, 1000, "2026-01-13 00:00:00")
-        Assert.That(Cash.Dlookup(New Date(2026, 1, 13)), [Is].EqualTo(120))
-        Assert.That(Cash.Dlookup(New Date(2026, 1, 1)), [Is].EqualTo(0))
+        Document(50, 500, "2026-01-11 00:00:00", 2)
+        Document(50, 70, "2026-01-11 00:00:00", 1, 0)
+        Assert.That(Cash.Dlookup(New Date(2026, 1, 13), 1), [Is].EqualTo(120), "the desk's switched-on rows only")
+        Assert.That(Cash.Dlookup(New Date(2026, 1, 1), 1), [Is].EqualTo(0))
     End Sub
 
     <Test> Public Sub FilterDateSelectsTheRangeWithTheLastDaysTimedRows()

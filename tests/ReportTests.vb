@@ -23,8 +23,10 @@ Public Class ReportTests
         Assert.That(Rows(frm), [Is].EqualTo({"3:7500/2", "4:8734,56/3", "7:/"}))
         Assert.That(Viewer(frm).Grid.DataSource, [Is].SameAs(Viewer(frm).LocalReport.Data()))
 
+        frm.Dataset_Subreport(0) = New DataSet
         frm.Filter_idКасса.SelectedValue = 2
         Pump()
+        Assert.That(frm.Dataset_Subreport(0), [Is].Null, "the subreport reads its data anew")
         Assert.That({frm.Filter_Date1.Value, frm.Filter_Date2.Value}, [Is].EqualTo({New Date(2026, 12, 2), New Date(2026, 12, 4)}), "the dates stay")
         Assert.That(Rows(frm), [Is].EqualTo({"5:0/1", "6:5000/2"}))
         Assert.That(Messages, [Is].Empty)
@@ -41,6 +43,21 @@ Public Class ReportTests
         Pump()
         Assert.That(Rows(frm), [Is].EqualTo({"4:8734,56/3", "7:/"}))
         Assert.That(Messages, [Is].Empty)
+    End Sub
+
+    <Test> Public Sub OpenReportSelectsTheReportItOpens()
+        Dim reports = INIT.ConfigTable("Reports")
+        Dim row = reports.Rows.Add(998, "Движение денег", "Ms Rdlc", True, "Catalog", "galdelix.Кассовая книга.rdlc", "SELECT * FROM [КАССА список]")
+        Try
+            Cash.OpenCashBook()
+            Pump()
+            Report().OpenReport(998)
+            Assert.That({Report().MyReportID.SelectedValue, Report().MyReportID.Text}, [Is].EqualTo({"998", "Движение денег"}))
+            Report().OpenReport(240)
+            Assert.That({Report().MyReportID.SelectedValue, Report().MyReportID.Text}, [Is].EqualTo({"240", "Кассовая книга"}))
+        Finally
+            reports.Rows.Remove(row)
+        End Try
     End Sub
 
     <Test> Public Sub CashBookButtonOpensTheDocumentsDay()

@@ -95,12 +95,13 @@ Namespace Controls
 
         ''' <summary>On leaving: a number takes its format, a text that fails the pattern turns red.</summary>
         Protected Overrides Sub OnLeave(e As EventArgs)
-            Dim number As Decimal
-            If My_FormatType = FormatType.Number AndAlso My_Format <> "" AndAlso Decimal.TryParse(Text, number) Then Text = Format(number, My_Format)
+            ' A number is checked in its plain form, so that the format's group separators fail no pattern.
+            Dim number As Decimal, plain As String = Text
+            If My_FormatType = FormatType.Number AndAlso My_Format <> "" AndAlso Decimal.TryParse(Text, number) Then plain = CStr(number) : Text = Format(number, My_Format)
             ForeColor = SystemColors.WindowText
             If Text <> "" AndAlso My_RegularExpression <> "" Then
                 Try
-                    If Not System.Text.RegularExpressions.Regex.IsMatch(Text, My_RegularExpression) Then ForeColor = Color.Red
+                    If Not System.Text.RegularExpressions.Regex.IsMatch(plain, My_RegularExpression) Then ForeColor = Color.Red
                 Catch ex As ArgumentException
                 End Try
             End If

@@ -37,10 +37,16 @@ Namespace Core
             Return Nothing
         End Function
 
-        Public Shared Function GetDataset(ByVal SQL As String, Optional ByVal CommandType1 As CommandType = CommandType.Text, Optional ByVal ConnectionID As Integer = -1) As DataSet
+        ''' <summary>The query's rows, with Values for its ? parameters in order; Nothing on an error.</summary>
+        Public Shared Function GetDataset(ByVal SQL As String, Optional ByVal CommandType1 As CommandType = CommandType.Text, Optional ByVal ConnectionID As Integer = -1, Optional ByVal Values() As Object = Nothing) As DataSet
             Try
                 Dim da As Common.DbDataAdapter = New MyAdapter().GetDbDataAdapter(SQL, CommandType1, ConnectionID, False)
                 If da Is Nothing Then Return Nothing
+                For Each v In If(Values, {})
+                    Dim p As Common.DbParameter = da.SelectCommand.CreateParameter()
+                    p.Value = v
+                    da.SelectCommand.Parameters.Add(p)
+                Next
                 Dim ds As New DataSet
                 da.Fill(ds)
                 ErrorText = ""
