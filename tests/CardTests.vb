@@ -179,7 +179,7 @@ Public Class CardTests
         Assert.That(frm.Email.ForeColor, [Is].Not.EqualTo(Color.Red))
         frm.КПП.Text = "abc"
         Leave(frm.КПП)
-        Assert.That(frm.КПП.ForeColor, [Is].Not.EqualTo(Color.Red), "a pattern that does not compile checks nothing")
+        Assert.That(frm.КПП.ForeColor, [Is].Not.EqualTo(Color.Red), "a box with no pattern checks nothing")
 
         Dim doc = Card(Of formКассовыеДокументы)("Каталог_КассовыеДокументы")
         doc.Сумма.Text = "1234,5"
