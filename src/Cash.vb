@@ -95,10 +95,10 @@ Public Class Cash
         Try
             ' The running balance and page numbers follow the row order the adapter's query
             ' returns, so that order must be chronological.
-            Dim TableAdapterManager As New ReportsApp_DataSetTableAdapters.КАССА_списокTableAdapter
-            TableAdapterManager.Connection.ConnectionString = ConnectionString()
+            Dim TableAdapter As New ReportsApp_DataSetTableAdapters.КАССА_списокTableAdapter
+            TableAdapter.Connection.ConnectionString = ConnectionString()
             Dim Списки As New ReportsApp_DataSet.КАССА_списокDataTable
-            TableAdapterManager.Fill(Списки)
+            TableAdapter.Fill(Списки)
 
             Dim Saldo As Double = 0 'входящее saldo
             Dim Лист As Integer 'Номер листа
@@ -130,9 +130,9 @@ Public Class Cash
                     End If
                 End If
             Next
-            TableAdapterManager.Update(Списки)
+            TableAdapter.Update(Списки)
             Списки.Dispose()
-            TableAdapterManager.Dispose()
+            TableAdapter.Dispose()
 
         Catch myException As Exception
             MsgBox(myException.ToString, vbExclamation, "Администратор.РасчетСальдо")

@@ -1,7 +1,7 @@
 Imports Microsoft.Reporting.WinForms
 Imports galdelix.Core
 Public Class formОтчеты
-    Private Sub Form_OpenReports_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub formОтчеты_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' The catalog is built here only when no caller filled ReportsList through SetFormReport
         ' before the form was shown.
         If ReportsList.Count = 0 Then Me.SetFormReport(ReportGroup.Catalog, Nothing)
@@ -247,7 +247,7 @@ Public Class formОтчеты
             ReportViewer1.LocalReport.DataSources.Clear()
             ' "DataSet1" must match the dataset name inside the rdlc.
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", LoadReportData(ReportID)))
-            AddHandler ReportViewer1.LocalReport.SubreportProcessing, AddressOf Me.LocalReport_SubreportProcessingForum
+            AddHandler ReportViewer1.LocalReport.SubreportProcessing, AddressOf Me.LocalReport_SubreportProcessing
 
             If Dataset_Subreport(0) IsNot Nothing Then Dataset_Subreport(0).Dispose() : Dataset_Subreport(0) = Nothing
             If Dataset_Subreport(1) IsNot Nothing Then Dataset_Subreport(1).Dispose() : Dataset_Subreport(1) = Nothing
@@ -258,7 +258,7 @@ Public Class formОтчеты
         ReportViewer1.RefreshReport()
     End Sub
 
-    Private Sub LocalReport_SubreportProcessingForum(ByVal sender As Object, ByVal e As SubreportProcessingEventArgs)
+    Private Sub LocalReport_SubreportProcessing(ByVal sender As Object, ByVal e As SubreportProcessingEventArgs)
         ' Only the first data source name of the subreport is supplied.
         e.DataSources.Add(New ReportDataSource(e.DataSourceNames(0), LoadSubReportData(e)))
     End Sub

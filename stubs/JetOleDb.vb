@@ -107,7 +107,7 @@ Namespace Microsoft.Jet.OLEDB
             Return Regex.Replace(sql, "@@IDENTITY", "last_insert_rowid()", RegexOptions.IgnoreCase)
         End Function
 
-        Private Sub Prepare_()
+        Private Sub PrepareInner()
             Inner.CommandText = If(CommandType = CommandType.TableDirect, "SELECT * FROM [" & CommandText & "]", ToSqlite(CommandText))
             Inner.Connection = jetConnection.Inner
         End Sub
@@ -142,11 +142,11 @@ Namespace Microsoft.Jet.OLEDB
             Inner.Cancel()
         End Sub
         Public Overrides Function ExecuteNonQuery() As Integer
-            Prepare_()
+            PrepareInner()
             Return Inner.ExecuteNonQuery()
         End Function
         Public Overrides Function ExecuteScalar() As Object
-            Prepare_()
+            PrepareInner()
             Return Inner.ExecuteScalar()
         End Function
         Public Overrides Sub Prepare()
@@ -155,7 +155,7 @@ Namespace Microsoft.Jet.OLEDB
             Return New SqliteParameter
         End Function
         Protected Overrides Function ExecuteDbDataReader(behavior As CommandBehavior) As DbDataReader
-            Prepare_()
+            PrepareInner()
             Return Inner.ExecuteReader(behavior)
         End Function
     End Class
