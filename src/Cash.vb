@@ -14,7 +14,7 @@ Public Class Cash
     Public Shared Sub OpenCashBook(Optional ByVal Date1 As Date = #12:00:00 AM#, Optional ByVal Date2 As Date = #12:00:00 AM#)
         ' Both defaults equal DateTime.MinValue, the same value TopButtonClick passes explicitly.
         Dim frm As New formОтчеты
-        frm.OpenReport(240, Date1, Date2)
+        frm.OpenReport(DoCmd.Кассовая_книга, Date1, Date2)
         frm.Show()
     End Sub
 
@@ -60,7 +60,7 @@ Public Class Cash
                 Dlookup = INIT.nz(oDataSet.Tables(0).Rows(0).Item(0), 0)
             End If
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Function
 

@@ -56,11 +56,7 @@ Public Class DoCmd
         End Try
     End Function
 
-    ''' <summary>
-    ''' This must stay equal to the literal 240 used in Cash.OpenCashBook, so both open the same
-    ''' report.
-    ''' </summary>
-    Private Const Кассовая_книга As Integer = 240
+    Friend Const Кассовая_книга As Integer = 240
     Private Const Техническое_задание As Integer = 241
     ''' <summary>
     ''' Кнопки вверху формы
@@ -94,7 +90,5 @@ Public Class DoCmd
     ''' <param name="row"></param>
     ''' <remarks></remarks>
     Public Shared Sub DefaultValuesNeeded_Catalog(ByVal sender As Object, ByRef row As System.Data.DataRow)
-        Dim ctl As Control = sender
-
     End Sub
 End Class

@@ -1,6 +1,5 @@
 Option Compare Text
 
-Imports System.Object
 Imports Microsoft.Office.Interop
 Imports System.IO
 Imports galdelix.Core
@@ -36,15 +35,14 @@ Public Class ReportMsWordDot
     Public Function OpenReport(ByVal rpt As Reports) As String
         Try
             OpenReport = ""
-            Dim eFolder As App.FolderType = 3
-            Dim sFileName As String = App.FileName(eFolder, rpt.ReportTemplate, False)
+            Dim sFileName As String = App.FileName(App.FolderType.Templates, rpt.ReportTemplate, False)
             ' The name only changes the folder and extension. ...\Templates\Act.dot becomes
             ' ...\Отчеты\Act.doc. Nothing is saved here.
             Dim saveFileName As String = Replace(sFileName, "Templates", "Отчеты").Replace(".dot", ".doc")
             'Проверка наличия файла
             If Not IO.File.Exists(sFileName) Then
                 ' A missing template returns "" before Word is started.
-                MsgBox("Проверьте шаблон: " & sFileName, 48, "Admin")
+                MsgBox("Проверьте шаблон: " & sFileName, MsgBoxStyle.Exclamation, "Admin")
                 Exit Function
             End If
             'Запускаем Word
@@ -61,7 +59,7 @@ Public Class ReportMsWordDot
                 For Each myRow As DataRow In myData.Rows
                     ' Word deletes a bookmark whose text is written, so a copy of the list is walked.
                     For Each book In appWord.ActiveDocument.Bookmarks.Cast(Of Word.Bookmark).ToList
-                        fName = book.name.ToString
+                        fName = book.Name
                         ' A field shown twice uses bookmarks with the suffix 1 or 2, so Сумма1 and
                         ' Сумма2 both read column Сумма. Any bookmark name ending in 1 or 2 loses
                         ' that character.
@@ -75,7 +73,7 @@ Public Class ReportMsWordDot
                                 ' is absent it throws, and the function returns "".
                                 book.Range.Text = Controls.ReportMoney.fLabelRusMoney(Sum, NZ(myRow!НДС, 0), NZ(myRow!СуммаНДС, 0), "-")
                             ElseIf fName = "Сумма" Then
-                                book.Range.Text = Controls.ReportMoney.fLabelCopecks(CDbl(NZ(myRow!Сумма, 0)), "-")
+                                book.Range.Text = Controls.ReportMoney.fLabelCopecks(NZ(myRow!Сумма, 0), "-")
                             ElseIf fName Like "ДатаПропись" Then
                                 ' The month name comes from the current culture.
                                 book.Range.Text = Format(myRow!Дата, "dd MMMM yyyy") & " г."
@@ -91,7 +89,7 @@ Public Class ReportMsWordDot
 
             OpenReport = saveFileName
         Catch myException As Exception
-            MsgBox(myException.Message, 48, "ReportMsWord.OpenReport")
+            MsgBox(myException.Message, MsgBoxStyle.Exclamation, "ReportMsWord.OpenReport")
             OpenReport = ""
         End Try
     End Function

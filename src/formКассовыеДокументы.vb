@@ -1,7 +1,6 @@
 Imports galdelix.Core
 Imports Microsoft.Reporting.WinForms
 Imports galdelix.Controls
-Imports System.Object
 Public Class formКассовыеДокументы
     Dim ReportID As Integer
 
@@ -50,7 +49,7 @@ Public Class formКассовыеДокументы
         If InStr(report.ListQueries, "WHERE") = 0 Then
             ' The WHERE filter on idДокумент is added only if the query has none. Val turns a
             ' blank or non-numeric code into 0, so only digits reach the SQL text.
-            report.ListQueries = "SELECT * FROM " + CStr(report.ListQueries) + " WHERE [idДокумент]=" + CStr(CLng(Val(Me.idДокумент.Text)))
+            report.ListQueries = "SELECT * FROM " + report.ListQueries + " WHERE [idДокумент]=" + CStr(CLng(Val(Me.idДокумент.Text)))
         End If
 
         R.OpenReport(report)

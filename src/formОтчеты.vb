@@ -111,16 +111,16 @@ Public Class formОтчеты
         If Me.Visible Then MyReportID_SelectedIndexChanged(Nothing, Nothing)
     End Sub
 
-    Private Function LoadReportData(SubReportID As Integer) As DataTable
+    Private Function LoadReportData(ReportID As Integer) As DataTable
         Dim ds As DataSet = Nothing
         Dim SQL = ""
         Try
-            Dim ReportQuery As ReportData = ReportsList(SubReportID)
-            SQL = ReportQuery.ReportQuery
+            Dim ReportData1 As ReportData = ReportsList(ReportID)
+            SQL = ReportData1.ReportQuery
             Dim CommandType1 = CommandType.TableDirect
             ' Text containing " FROM" runs as SQL, and anything else is read as a table name.
             If InStr(SQL, " FROM", CompareMethod.Text) > 0 Then CommandType1 = CommandType.Text
-            If ReportQuery.ParamCaption = "Кассовая книга" Then
+            If ReportData1.ParamCaption = "Кассовая книга" Then
                 ' Appending "" turns Nothing into "", so a report with no register selected runs
                 ' unfiltered.
                 If Filter_idКасса.SelectedValue & "" <> "" Then
@@ -236,7 +236,7 @@ Public Class formОтчеты
             If ReportData1.ParamCaption = "Техническое задание" Then
                 Dim i As String
                 For Each i In {"Logo_300.png", "Logo_400.png"}
-                    Dim i_file As String = My.Application.Info.DirectoryPath.ToString & "\Images\" & i
+                    Dim i_file As String = My.Application.Info.DirectoryPath & "\Images\" & i
                     If IO.File.Exists(i_file) Then
                         Dim pParam = New ReportParameter("Param_ImageLogo", "file://" & i_file)
                         Me.ReportViewer1.LocalReport.SetParameters(New ReportParameter() {pParam})
@@ -264,7 +264,6 @@ Public Class formОтчеты
     End Sub
 
     Private Function LoadSubReportData(e As SubreportProcessingEventArgs) As DataTable
-        Dim ds As DataSet = Nothing
         Dim SQL = ""
         Dim Index_Dataset = 0
         Dim RowFilter = ""
@@ -302,8 +301,6 @@ Public Class formОтчеты
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Critical, "Form_OpenReports.LoadForumData")
             LoadSubReportData = Nothing
-        Finally
-            If ds IsNot Nothing Then ds.Dispose()
         End Try
 
     End Function
